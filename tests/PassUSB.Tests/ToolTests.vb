@@ -6,11 +6,15 @@ Public Class ToolTests
         NewVault("secret")
         Forms.Form1.PasswordStrengthVerifierToolStripMenuItem.PerformClick()
         With Forms.PasswordStrength
+            .TextBox1.Text = "12"
+            Assert.Equal(10, .ProgressBar1.Value)
             .TextBox1.Text = "abc"
             Assert.Equal(25, .ProgressBar1.Value)
             .TextBox1.Text = "abcdefgh"
             Assert.Equal(40, .ProgressBar1.Value)
             Assert.Equal(Drawing.Color.Orange, .ProgressBar1.ForeColor)
+            .TextBox1.Text = "Abcdefgh"
+            Assert.Equal(Drawing.Color.LightGreen, .ProgressBar1.ForeColor)
             .TextBox1.Text = "Abcdefgh+1"
             Assert.Equal(100, .ProgressBar1.Value)
             Assert.Equal(Drawing.Color.Green, .ProgressBar1.ForeColor)

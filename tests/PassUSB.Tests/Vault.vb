@@ -15,7 +15,7 @@ Module Vault
     End Property
 
     ' Makes a new program folder from the build's output, as a new install, and works in it.
-    Function NewFolder() As String
+    Sub NewFolder()
         Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())
         IO.Directory.CreateDirectory(Folder)
         For Each Pattern As String In {"ZalsaVan.*", "Uninstall.*", "System.*", "Master.dat"}
@@ -25,8 +25,7 @@ Module Vault
         Next
         Environment.CurrentDirectory = Folder
         StartAnswering()
-        Return Folder
-    End Function
+    End Sub
 
     ' Answers each modal form with the next queued answer, else OK, and notes its title.
     Sub StartAnswering()
@@ -92,6 +91,7 @@ Module Vault
         If Not RunApart.WaitForExit(60000) Then RunApart.Kill()
     End Function
 
+    ' The process of its own: answers Yes to the first question, as the user who asked for the item.
     Sub Main(ByVal Args() As String)
         StartAnswering()
         Answers.Enqueue(DialogResult.Yes)
