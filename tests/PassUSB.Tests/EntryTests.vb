@@ -1,13 +1,10 @@
 ' Password entries: NewPassword's add and edit, and Form1's delete, search, copy, CSV and exit.
 Public Class EntryTests
 
-    ReadOnly Mail As String() = {"Mail", "alice", "pw1", "http://mail.example", "notes"}
-    ReadOnly Bank As String() = {"Bank", "bob", "pw2", "", ""}
-
     <Fact>
     Public Sub AddedEntriesAreShownAndComeBackAfterARestart()
         NewVault("secret", Mail, Bank)
-        Dim Expected As String() = {"Mail|alice|pw1|http://mail.example|notes", "Bank|bob|pw2||"}
+        Dim Expected As String() = {MailRow, "Bank|bob|pw2||"}
         Assert.Equal(Expected, Rows(Forms.Form1.ListView1))
         Assert.Equal("2 passwords in the database.", Forms.Form1.ToolStripStatusLabel1.Text)
         Assert.DoesNotContain("alice", IO.File.ReadAllText("Database.dat"))
@@ -31,7 +28,7 @@ Public Class EntryTests
 
         Restart()
         Login("secret")
-        Assert.Equal({"Mail|alice|pw1|http://mail.example|notes", "Bank|carol|pw2||new notes"}, Rows(Forms.Form1.ListView1))
+        Assert.Equal({MailRow, "Bank|carol|pw2||new notes"}, Rows(Forms.Form1.ListView1))
     End Sub
 
     <Fact>
@@ -76,7 +73,7 @@ Public Class EntryTests
         Forms.Form1.ToolStripTextBox1.Text = "MAIL.EX"
         Forms.Form1.ToolStripButton5.PerformClick()
         Assert.Equal({"Error", "Search Results"}, Titles)
-        Assert.Equal({"Mail|alice|pw1|http://mail.example|notes"}, Rows(Forms.Form1.TempList))
+        Assert.Equal({MailRow}, Rows(Forms.Form1.TempList))
         Assert.False(Forms.Form1.ListView1.Visible)
         Assert.False(Forms.Form1.ToolStripButton1.Enabled)
 
@@ -112,7 +109,7 @@ Public Class EntryTests
         Forms.Form1.ImportToolStripMenuItem.PerformClick()
         Restart()
         Login("other")
-        Assert.Equal({"Mail|alice|pw1|http://mail.example|notes", "Bank|bob|pw2||"}, Rows(Forms.Form1.ListView1))
+        Assert.Equal({MailRow, "Bank|bob|pw2||"}, Rows(Forms.Form1.ListView1))
     End Sub
 
     <Fact>

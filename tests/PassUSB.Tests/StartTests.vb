@@ -1,8 +1,6 @@
 ' The start, the master password and Reset All Settings.
 Public Class StartTests
 
-    ReadOnly Mail As String() = {"Mail", "alice", "pw1", "http://mail.example", "notes"}
-
     <Fact>
     Public Sub FirstStartChoosesTheMasterPasswordAndOpensAnEmptyVault()
         NewFolder()
@@ -29,7 +27,7 @@ Public Class StartTests
         Assert.False(Forms.Form1.Visible)
 
         Login("secret")
-        Assert.Equal({"Mail|alice|pw1|http://mail.example|notes"}, Rows(Forms.Form1.ListView1))
+        Assert.Equal({MailRow}, Rows(Forms.Form1.ListView1))
     End Sub
 
     <Fact>
@@ -50,7 +48,7 @@ Public Class StartTests
         Login("old")
         Assert.False(Forms.Form1.Visible)
         Login("new")
-        Assert.Equal({"Mail|alice|pw1|http://mail.example|notes"}, Rows(Forms.Form1.ListView1))
+        Assert.Equal({MailRow}, Rows(Forms.Form1.ListView1))
     End Sub
 
     <Fact>

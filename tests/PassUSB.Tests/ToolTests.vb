@@ -56,7 +56,7 @@ Public Class ToolTests
 
     <Fact>
     Public Sub UsbWizardInstallsAVaultThatOpensWithTheSameMasterPassword()
-        NewVault("secret", {"Mail", "alice", "pw1", "http://mail.example", "notes"})
+        NewVault("secret", Mail)
         Forms.Form1.ToolStripButton4.PerformClick()
         Forms.USBWizard.Button1.PerformClick()
         Dim Drive As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())
@@ -70,7 +70,7 @@ Public Class ToolTests
         Assert.True(IO.File.Exists("ZalsaVan.exe"))
         Restart()
         Login("secret")
-        Assert.Equal({"Mail|alice|pw1|http://mail.example|notes"}, Rows(Forms.Form1.ListView1))
+        Assert.Equal({MailRow}, Rows(Forms.Form1.ListView1))
     End Sub
 
     <Fact>
