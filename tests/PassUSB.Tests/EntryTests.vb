@@ -4,7 +4,7 @@ Public Class EntryTests
     <Fact>
     Public Sub AddedEntriesAreShownAndComeBackAfterARestart()
         NewVault("secret", Mail, Bank)
-        Dim Expected As String() = {MailRow, "Bank|bob|pw2||"}
+        Dim Expected As String() = {MailRow, BankRow}
         Assert.Equal(Expected, Rows(Forms.Form1.ListView1))
         Assert.Equal("2 passwords in the database.", Forms.Form1.ToolStripStatusLabel1.Text)
         Assert.DoesNotContain("alice", IO.File.ReadAllText("Database.dat"))
@@ -63,7 +63,7 @@ Public Class EntryTests
 
         Restart()
         Login("secret")
-        Assert.Equal({"Bank|bob|pw2||"}, Rows(Forms.Form1.ListView1))
+        Assert.Equal({BankRow}, Rows(Forms.Form1.ListView1))
     End Sub
 
     <Fact>
@@ -109,7 +109,7 @@ Public Class EntryTests
         Forms.Form1.ImportToolStripMenuItem.PerformClick()
         Restart()
         Login("other")
-        Assert.Equal({MailRow, "Bank|bob|pw2||"}, Rows(Forms.Form1.ListView1))
+        Assert.Equal({MailRow, BankRow}, Rows(Forms.Form1.ListView1))
     End Sub
 
     <Fact>

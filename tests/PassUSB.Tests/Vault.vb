@@ -8,10 +8,11 @@ Module Vault
     Public ReadOnly Titles As New List(Of String)
     Private WithEvents Answerer As Timer
 
-    ' Two entries as NewPassword takes them, and the first as Rows shows it.
+    ' Two entries as NewPassword takes them, and each as Rows shows it.
     Public ReadOnly Mail As String() = {"Mail", "alice", "pw1", "http://mail.example", "notes"}
     Public ReadOnly Bank As String() = {"Bank", "bob", "pw2", "", ""}
     Public Const MailRow As String = "Mail|alice|pw1|http://mail.example|notes"
+    Public Const BankRow As String = "Bank|bob|pw2||"
 
     ReadOnly Property Forms As Global.PassUSB.My.MyProject.MyForms
         Get
