@@ -78,28 +78,29 @@ Public Class Form1
     Public Function SavePasswords(ByVal filename As String, ByVal lv As ListView) As Boolean
         EncryptFile(filename)
         Try
-            Dim sw As New System.IO.StreamWriter(filename)
+            Using sw As New System.IO.StreamWriter(filename)
 
-            ' write out the 'header' row
-            For i As Integer = 0 To lv.Columns.Count - 1
-                sw.Write(AES_Encrypt(lv.Columns(i).Text, PublicPasswordString) & ",")
-            Next
-            sw.WriteLine()
-
-            ' write the data in each row
-            For i As Integer = 0 To lv.Items.Count - 1
-
-                ' write the data in each column,
-                ' separated by a comma
-                For j As Integer = 0 To lv.Columns.Count - 1
-                    sw.Write(AES_Encrypt(lv.Items(i).SubItems(j).Text, PublicPasswordString) & ",")
+                ' write out the 'header' row
+                For i As Integer = 0 To lv.Columns.Count - 1
+                    sw.Write(AES_Encrypt(lv.Columns(i).Text, PublicPasswordString) & ",")
                 Next
                 sw.WriteLine()
 
-            Next
+                ' write the data in each row
+                For i As Integer = 0 To lv.Items.Count - 1
 
-            sw.Close()
+                    ' write the data in each column,
+                    ' separated by a comma
+                    For j As Integer = 0 To lv.Columns.Count - 1
+                        sw.Write(AES_Encrypt(lv.Items(i).SubItems(j).Text, PublicPasswordString) & ",")
+                    Next
+                    sw.WriteLine()
+
+                Next
+
+            End Using
         Catch ex As Exception
+            MsgBox("The password database could not be saved.", vbOKOnly + vbExclamation, "Error")
             Return False
         End Try
 
@@ -157,7 +158,7 @@ Public Class Form1
             AES.Key = hash
             AES.Mode = System.Security.Cryptography.CipherMode.ECB
             Dim DESEncrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateEncryptor
-            Dim Buffer As Byte() = System.Text.ASCIIEncoding.ASCII.GetBytes(input)
+            Dim Buffer As Byte() = System.Text.Encoding.UTF8.GetBytes(input)
             encrypted = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
             Return encrypted
         Catch ex As Exception
@@ -178,7 +179,7 @@ Public Class Form1
             AES.Mode = System.Security.Cryptography.CipherMode.ECB
             Dim DESDecrypter As System.Security.Cryptography.ICryptoTransform = AES.CreateDecryptor
             Dim Buffer As Byte() = Convert.FromBase64String(input)
-            decrypted = System.Text.ASCIIEncoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+            decrypted = System.Text.Encoding.UTF8.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
             Return decrypted
         Catch ex As Exception
         End Try
@@ -396,7 +397,7 @@ Public Class Form1
     End Sub
 
     Private Sub ImportToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ImportToolStripMenuItem.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenFileDialog1.FileName.ToString.Length < 1 Then Exit Sub
         Dim result As Integer = MsgBox("Importing a CSV file will clear your database. Please make sure you have backed up your passwords (Export CSV).", MsgBoxStyle.OkCancel, "Warning")
         If result = MsgBoxResult.Ok Then
@@ -405,25 +406,25 @@ Public Class Form1
     End Sub
 
     Private Sub ExportToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExportToolStripMenuItem.Click
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If SaveFileDialog1.FileName.ToString.Length < 1 Then Exit Sub
-        ExportCSV(SaveFileDialog1.FileName, ListView1)
+        If Not ExportCSV(SaveFileDialog1.FileName, ListView1) Then Exit Sub
         MsgBox("Your password database has been exported to a file. Please note that this file is not secure - all passwords are saved in plain text.", vbOKOnly + vbInformation, "Passwords Exported")
     End Sub
 
     Function ImportCSV(ByVal file As String)
         Dim PasswordFile As String = file
-        Dim myfile() As String = IO.File.ReadAllLines(PasswordFile)
+        Dim myfile As New FileIO.TextFieldParser(PasswordFile) With {.Delimiters = {","}, .TrimWhiteSpace = False}
 
         ' load in the 'header' info
-        Dim linedata() As String = myfile(0).Split(",")
+        Dim linedata() As String = myfile.ReadFields()
 
         ' then for each row
-        For i = 1 To myfile.Length - 1
+        Do Until myfile.EndOfData
 
-            ' split the comma-delimited string
-            ' into an array
-            linedata = myfile(i).Split(",")
+            ' split the comma-delimited string,
+            ' quoted fields whole, into an array
+            linedata = myfile.ReadFields()
 
             ' create a new ListViewItem,
             ' based on the first array value
@@ -437,7 +438,8 @@ Public Class Form1
 
             ' and add the item to the listview
             ListView1.Items.Add(lvitem)
-        Next
+        Loop
+        myfile.Close()
 
         UpdateToolStrip()
 
@@ -448,26 +450,27 @@ Public Class Form1
 
     Function ExportCSV(ByVal file As String, ByVal lv As ListView)
         Try
-            Dim sw As New System.IO.StreamWriter(file)
-            For i As Integer = 0 To lv.Columns.Count - 1
-                sw.Write(lv.Columns(i).Text & ",")
-            Next
-            sw.WriteLine()
-
-            ' write the data in each row
-            For i As Integer = 0 To lv.Items.Count - 1
-
-                ' write the data in each column,
-                ' separated by a comma
-                For j As Integer = 0 To lv.Columns.Count - 1
-                    sw.Write(lv.Items(i).SubItems(j).Text & ",")
+            Using sw As New System.IO.StreamWriter(file)
+                For i As Integer = 0 To lv.Columns.Count - 1
+                    sw.Write(lv.Columns(i).Text & ",")
                 Next
                 sw.WriteLine()
 
-            Next
+                ' write the data in each row
+                For i As Integer = 0 To lv.Items.Count - 1
 
-            sw.Close()
+                    ' write the data in each column, quoted,
+                    ' separated by a comma
+                    For j As Integer = 0 To lv.Columns.Count - 1
+                        sw.Write("""" & lv.Items(i).SubItems(j).Text.Replace("""", """""") & """,")
+                    Next
+                    sw.WriteLine()
+
+                Next
+
+            End Using
         Catch ex As Exception
+            MsgBox("The passwords could not be exported.", vbOKOnly + vbExclamation, "Error")
             Return False
         End Try
 

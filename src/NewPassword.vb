@@ -1,5 +1,12 @@
 Public Class NewPassword
 
+    ' The entry that Form1 opened for editing, kept while another may be selected.
+    Dim Entry As ListViewItem
+
+    Private Sub NewPassword_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        If Button3.Enabled Then Entry = Form1.ListView1.SelectedItems(0)
+    End Sub
+
     ' Button1 adds a new entry; Button3 saves the entry that Form1 opened for editing.
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click, Button3.Click
         If MaskedTextBox1.Text <> MaskedTextBox2.Text Then
@@ -13,7 +20,7 @@ Public Class NewPassword
             Form1.ListView1.Items.Add(New ListViewItem(Fields))
         Else
             For i As Integer = 0 To Fields.Length - 1
-                Form1.ListView1.SelectedItems(0).SubItems(i).Text = Fields(i)
+                Entry.SubItems(i).Text = Fields(i)
             Next
         End If
 

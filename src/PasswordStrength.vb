@@ -46,17 +46,18 @@ Public Class PasswordStrength
             End If
         End If
 
-        ' This range tops out at 19 characters, or 95, just under the bar's maximum.
-        If TextBox1.Text.Length > 7 And TextBox1.Text.Length < 20 Then
+        ' From 20 characters on, the bar stays at its maximum, 100.
+        If TextBox1.Text.Length > 7 Then
 
             ProgressBar1.ForeColor = Color.Red
-            ProgressBar1.Value = (TextBox1.Text.Length * 5)
+            ProgressBar1.Value = Math.Min(TextBox1.Text.Length * 5, 100)
 
             Dim i As Integer = 0
 
             Dim Letters As Integer = 0
             Dim Symbols As Integer = 0
             Dim Upcase As Integer = 0
+            Dim Digits As Integer = 0
 
 
             While i < TextBox1.Text.Length
@@ -73,24 +74,28 @@ Public Class PasswordStrength
                     Upcase = Upcase + 1
                 End If
 
+                If Char.IsDigit(TextBox1.Text(i)) = True Then
+                    Digits = Digits + 1
+                End If
+
                 i = i + 1
             End While
 
             ' These checks run in order and each overwrites the colour, so the last one that
             ' matches decides it.
-            If Letters > 2 Then ' Weak + Moderate 
+            If Letters > 2 And Digits > 0 Then ' Weak + Moderate 
 
                 ProgressBar1.ForeColor = Color.Orange
 
-                ProgressBar1.Value = (TextBox1.Text.Length * 5)
+                ProgressBar1.Value = Math.Min(TextBox1.Text.Length * 5, 100)
             End If
 
 
-            If Upcase > 0 Then ' Weak + Moderate + VeryModerate
+            If Upcase > 0 And Digits > 0 Then ' Weak + Moderate + VeryModerate
 
                 ProgressBar1.ForeColor = Color.LightGreen
 
-                ProgressBar1.Value = (TextBox1.Text.Length * 5)
+                ProgressBar1.Value = Math.Min(TextBox1.Text.Length * 5, 100)
             End If
 
             If Letters > 0 And Upcase > 0 And Symbols > 0 Then ' Weak + Moderate + VeryModerate + Good

@@ -15,13 +15,15 @@ Public Class EntryTests
     End Sub
 
     <Fact>
-    Public Sub EditSavesTheNewValuesIntoTheSelectedEntry()
+    Public Sub EditSavesTheNewValuesIntoTheEntryItOpened()
         NewVault("secret", Mail, Bank)
         Forms.Form1.ListView1.Items(1).Selected = True
         Forms.Form1.ToolStripButton2.PerformClick()
         Dim Edit As NewPassword = Application.OpenForms.OfType(Of NewPassword).Single()
         Assert.Equal("Edit Password Entry", Edit.Text)
         Assert.Equal("pw2", Edit.MaskedTextBox2.Text)
+        Forms.Form1.ListView1.Items(1).Selected = False
+        Forms.Form1.ListView1.Items(0).Selected = True
         Edit.TextBox2.Text = "carol"
         Edit.TextBox4.Text = "new notes"
         Edit.Button3.PerformClick()
@@ -99,10 +101,10 @@ Public Class EntryTests
     <Fact>
     Public Sub ExportedCsvImportsIntoAnotherVault()
         NewVault("secret", Mail, Bank)
-        Dim Csv As String = IO.Path.GetTempFileName()
+        Dim Csv As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".csv")
         Forms.Form1.SaveFileDialog1.FileName = Csv
         Forms.Form1.ExportToolStripMenuItem.PerformClick()
-        Assert.Equal({"Title,Username,Password,Website URL,Notes,", "Mail,alice,pw1,http://mail.example,notes,", "Bank,bob,pw2,,,"}, IO.File.ReadAllLines(Csv))
+        Assert.Equal({"Title,Username,Password,Website URL,Notes,", """Mail"",""alice"",""pw1"",""http://mail.example"",""notes, café"",", """Bank"",""bob"",""pw2"","""","""","}, IO.File.ReadAllLines(Csv))
 
         NewVault("other")
         Forms.Form1.OpenFileDialog1.FileName = Csv

@@ -10,14 +10,19 @@ Public Class ToolTests
             Assert.Equal(10, .ProgressBar1.Value)
             .TextBox1.Text = "abc"
             Assert.Equal(25, .ProgressBar1.Value)
-            .TextBox1.Text = "abcdefgh"
-            Assert.Equal(40, .ProgressBar1.Value)
+            .TextBox1.Text = "abcdefghij"
+            Assert.Equal(50, .ProgressBar1.Value)
+            Assert.Equal(Drawing.Color.Red, .ProgressBar1.ForeColor)
+            .TextBox1.Text = "abcdefgh1"
             Assert.Equal(Drawing.Color.Orange, .ProgressBar1.ForeColor)
-            .TextBox1.Text = "Abcdefgh"
+            .TextBox1.Text = "Abcdefgh1"
             Assert.Equal(Drawing.Color.LightGreen, .ProgressBar1.ForeColor)
             .TextBox1.Text = "Abcdefgh+1"
             Assert.Equal(100, .ProgressBar1.Value)
             Assert.Equal(Drawing.Color.Green, .ProgressBar1.ForeColor)
+            .TextBox1.Text = "abcdefghijklmnopqrstuv"
+            Assert.Equal(100, .ProgressBar1.Value)
+            Assert.Equal(Drawing.Color.Red, .ProgressBar1.ForeColor)
             .Button1.PerformClick()
             Assert.False(.Visible)
         End With

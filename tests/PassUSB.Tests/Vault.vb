@@ -9,9 +9,9 @@ Module Vault
     Private WithEvents Answerer As Timer
 
     ' Two entries as NewPassword takes them, and each as Rows shows it.
-    Public ReadOnly Mail As String() = {"Mail", "alice", "pw1", "http://mail.example", "notes"}
+    Public ReadOnly Mail As String() = {"Mail", "alice", "pw1", "http://mail.example", "notes, café"}
     Public ReadOnly Bank As String() = {"Bank", "bob", "pw2", "", ""}
-    Public Const MailRow As String = "Mail|alice|pw1|http://mail.example|notes"
+    Public Const MailRow As String = "Mail|alice|pw1|http://mail.example|notes, café"
     Public Const BankRow As String = "Bank|bob|pw2||"
 
     ReadOnly Property Forms As Global.PassUSB.My.MyProject.MyForms
@@ -33,7 +33,8 @@ Module Vault
         StartAnswering()
     End Sub
 
-    ' Answers each modal form with the next queued answer, else OK, and notes its title.
+    ' Answers each modal form with the next queued answer, else OK, and notes its title. A file
+    ' dialog's OK is its Open or Save button, which takes the file name that the test has set.
     Sub StartAnswering()
         Answers.Clear()
         Titles.Clear()
@@ -46,8 +47,13 @@ Module Vault
         For Each Box As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Box.Modal Then
                 Titles.Add(Box.Text)
-                Box.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
-                Box.Close()
+                Dim Answer As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+                If Answer = DialogResult.OK AndAlso (Box.Text = "Open" OrElse Box.Text = "Save As") Then
+                    Box.AcceptButton.PerformClick()
+                Else
+                    Box.DialogResult = Answer
+                    Box.Close()
+                End If
             End If
         Next
     End Sub
