@@ -114,7 +114,7 @@ Public Class Form1
         Else
             If ListView1.SelectedItems.Count > 0 Then
                 result = MsgBox("Are you sure you want to delete this password entry?", vbYesNoCancel, "Delete Password")
-                If result = 6 Then
+                If result = MsgBoxResult.Yes Then
                     For Each itm As ListViewItem In ListView1.SelectedItems
                         ListView1.Items.Remove(itm)
                     Next
