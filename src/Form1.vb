@@ -398,7 +398,7 @@ Public Class Form1
 
     Private Sub ImportToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ImportToolStripMenuItem.Click
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If OpenFileDialog1.FileName.ToString.Length < 1 Then Exit Sub
+        If OpenFileDialog1.FileName.Length < 1 Then Exit Sub
         Dim result As Integer = MsgBox("Importing a CSV file will clear your database. Please make sure you have backed up your passwords (Export CSV).", MsgBoxStyle.OkCancel, "Warning")
         If result = MsgBoxResult.Ok Then
             ImportCSV(OpenFileDialog1.FileName)
@@ -407,14 +407,13 @@ Public Class Form1
 
     Private Sub ExportToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExportToolStripMenuItem.Click
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If SaveFileDialog1.FileName.ToString.Length < 1 Then Exit Sub
+        If SaveFileDialog1.FileName.Length < 1 Then Exit Sub
         If Not ExportCSV(SaveFileDialog1.FileName, ListView1) Then Exit Sub
         MsgBox("Your password database has been exported to a file. Please note that this file is not secure - all passwords are saved in plain text.", vbOKOnly + vbInformation, "Passwords Exported")
     End Sub
 
     Function ImportCSV(ByVal file As String)
-        Dim PasswordFile As String = file
-        Dim myfile As New FileIO.TextFieldParser(PasswordFile) With {.Delimiters = {","}, .TrimWhiteSpace = False}
+        Dim myfile As New FileIO.TextFieldParser(file) With {.Delimiters = {","}, .TrimWhiteSpace = False}
 
         ' load in the 'header' info
         Dim linedata() As String = myfile.ReadFields()
@@ -428,7 +427,7 @@ Public Class Form1
 
             ' create a new ListViewItem,
             ' based on the first array value
-            Dim lvitem As New ListViewItem((linedata(0)))
+            Dim lvitem As New ListViewItem(linedata(0))
 
             ' then add the remaining array items
             ' as subitems of that listviewitem

@@ -104,7 +104,7 @@ Public Class PasswordStrength
 
                 '  Maximum Value
 
-                ProgressBar1.Value = (100)
+                ProgressBar1.Value = 100
             End If
 
 
